@@ -1,5 +1,5 @@
 ''' <summary>
-''' The startup form. It stays open, hidden, while Menu1 is shown; Menu1's Close buttons close it,
+''' The startup form. It stays open, hidden, while Menu1 is shown; Menu1 closes it when it closes,
 ''' which ends the program.
 ''' </summary>
 Public Class Login

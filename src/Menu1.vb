@@ -501,4 +501,11 @@ Public Class Menu1
         Me.Close()
         Login.Close()
     End Sub
+
+    ''' <summary>
+    ''' Closing this form by its title bar also closes the hidden Login, which ends the program.
+    ''' </summary>
+    Private Sub Menu1_FormClosed(ByVal sender As System.Object, ByVal e As System.Windows.Forms.FormClosedEventArgs) Handles Me.FormClosed
+        Login.Close()
+    End Sub
 End Class

@@ -71,7 +71,7 @@ Public Class MenuTests
     End Sub
 
     <Fact>
-    Public Sub EachCloseButtonClosesMenuAndLogin()
+    Public Sub EachCloseClosesMenuAndLogin()
         For Each page In {"Architect", "SpawnNPC", "SpawnObject"}
             Dim menu = OpenMenu(page)
             Dim login = JagexHouseBreaker_Lite.My.MyProject.Forms.Login
@@ -80,6 +80,11 @@ Public Class MenuTests
             Assert.True(menu.IsDisposed, page)
             Assert.True(login.IsDisposed, page)
         Next
+        ' The title bar's close button closes Menu1 without any of its buttons.
+        Dim titleBarMenu = OpenMenu("Architect")
+        Dim hiddenLogin = JagexHouseBreaker_Lite.My.MyProject.Forms.Login
+        titleBarMenu.Close()
+        Assert.True(hiddenLogin.IsDisposed)
     End Sub
 
     <Fact>
