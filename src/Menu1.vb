@@ -378,40 +378,40 @@ Public Class Menu1
     Private Sub Button9_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button9.Click
         ' Both start at 0. An empty or unmatched facing or type therefore ends up as 0, the same
         ' value "South" and "Wall/Door" produce, so the output cannot show the difference.
-        Dim facingG As Integer
-        Dim objtypeG As Integer
+        Dim facing As Integer
+        Dim objectType As Integer
         Dim checkChoice As Boolean
         ' Type mapping: "Wall/Door" is 0, "Item on the wall" is 5 and "Solid floor item" is 10.
         ' These must be set before the call strings below read them.
         checkChoice = ComboBox7.Text = "Wall/Door"
         If checkChoice = True Then
-            objtypeG = 0
+            objectType = 0
         End If
         checkChoice = ComboBox7.Text = "Item on the wall"
         If checkChoice = True Then
-            objtypeG = 5
+            objectType = 5
         End If
         checkChoice = ComboBox7.Text = "Solid floor item"
         If checkChoice = True Then
-            objtypeG = 10
+            objectType = 10
         End If
         ' Facing mapping: North is 2, East is 3, South is 0 and West is 1. This is not the list
         ' order, so reordering the combo items does not change the numbers.
         checkChoice = ComboBox5.Text = "North"
         If checkChoice = True Then
-            facingG = 2
+            facing = 2
         End If
         checkChoice = ComboBox5.Text = "East"
         If checkChoice = True Then
-            facingG = 3
+            facing = 3
         End If
         checkChoice = ComboBox5.Text = "South"
         If checkChoice = True Then
-            facingG = 0
+            facing = 0
         End If
         checkChoice = ComboBox5.Text = "West"
         If checkChoice = True Then
-            facingG = 1
+            facing = 1
         End If
         ' Runs after the mappings and only warns. The call is still built from empty coordinates
         ' or the default 0 values.
@@ -430,47 +430,47 @@ Public Class Menu1
             ' For example, X 3090, Y 3500, East and "Solid floor item" give
             ' "c.getPA().checkObjectSpawn(-1, 3090, 3500, 3, 10);" followed by the trailing
             ' comment.
-            TextBox9.Text = "c.getPA().checkObjectSpawn(-1, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(-1, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Invisible Wall"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(0, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(0, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Bank"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(2213, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(2213, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Portal"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(2467, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(2467, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Door"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(1591, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(1591, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Guilded Altar"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(409, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(409, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Chaos Altar"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(411, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(411, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Ancient Altar"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(6552, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(6552, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Lunar Altar"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(410, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(410, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Warning Sign"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(1032, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(1032, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
         checkChoice = ComboBox4.Text = "Lever"
         If checkChoice = True Then
-            TextBox9.Text = "c.getPA().checkObjectSpawn(2424, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facingG.ToString() + ", " + objtypeG.ToString() + ");     // Code created by Architect"
+            TextBox9.Text = "c.getPA().checkObjectSpawn(2424, " + TextBox11.Text + ", " + TextBox10.Text + ", " + facing.ToString() + ", " + objectType.ToString() + ");     // Code created by Architect"
         End If
     End Sub
 
